@@ -1,0 +1,56 @@
+Public Class frmMain
+    Dim NetherX, NetherY, NetherZ As Integer
+
+    Private Sub lblOverworldXHeader_Click(sender As Object, e As EventArgs) Handles lblOverworldXHeader.Click
+
+    End Sub
+
+    Private Sub lblOverworldX_Click(sender As Object, e As EventArgs) Handles lblOverworldX.Click
+
+    End Sub
+
+
+    Private Sub lblOverworldX_Click_1(sender As Object, e As EventArgs) Handles lblOverworldX.Click
+
+    End Sub
+
+    Private Sub btnCalc_Click(sender As Object, e As EventArgs) Handles btnCalcNROW.Click
+        ' CInt throws on empty or non-numeric text; outputs set before the failing field keep
+        ' their new values.
+        NetherX = CInt(txtNetherX.Text)
+        lblOverworldX.Text = CStr(Math.Floor(NetherX * 8))
+
+        NetherY = CInt(txtNetherY.Text)
+        ' Height is copied as typed, once CInt has accepted it.
+        lblOverworldY.Text = txtNetherY.Text
+        NetherZ = CInt(txtNetherZ.Text)
+        lblOverworldZ.Text = CStr(Math.Floor(NetherZ * 8))
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        txtNetherX.Text = String.Empty
+        txtNetherY.Text = String.Empty
+        txtNetherZ.Text = String.Empty
+
+        lblOverworldX.Text = String.Empty
+        lblOverworldY.Text = String.Empty
+        lblOverworldZ.Text = String.Empty
+    End Sub
+
+    Private Sub btnCalcOWNR_Click(sender As Object, e As EventArgs) Handles btnCalcOWNR.Click
+        NetherX = CInt(txtNetherX.Text)
+        ' Double division lets Math.Floor round toward negative infinity: 12 gives 1, -3 gives -1,
+        ' not 0.
+        lblOverworldX.Text = CStr(Math.Floor(NetherX / 8.0))
+
+        NetherY = CInt(txtNetherY.Text)
+        lblOverworldY.Text = txtNetherY.Text
+        NetherZ = CInt(txtNetherZ.Text)
+        lblOverworldZ.Text = CStr(Math.Floor(NetherZ / 8.0))
+
+    End Sub
+
+    Private Sub lblOverworldY_Click(sender As Object, e As EventArgs) Handles lblOverworldY.Click
+
+    End Sub
+End Class
