@@ -1,0 +1,67 @@
+Public Class frmMainTests
+    Implements IDisposable
+
+    Private ReadOnly form As New frmMain()
+
+    Public Sub New()
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+
+    Private Function Text(name As String) As String
+        Return form.Controls(name).Text
+    End Function
+
+    Private Sub Enter(x As String, y As String, z As String)
+        form.Controls("txtNetherX").Text = x
+        form.Controls("txtNetherY").Text = y
+        form.Controls("txtNetherZ").Text = z
+    End Sub
+
+    Private Sub Click(name As String)
+        CType(form.Controls(name), Button).PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub StartOpensTheWindowWithItsIcon()
+        Assert.True(form.Visible)
+        Assert.Equal("OverNether", form.Text)
+        Assert.Equal(FormStartPosition.CenterScreen, form.StartPosition)
+        Assert.NotNull(form.Icon)
+    End Sub
+
+    <Fact>
+    Public Sub NetherToOverworldMultipliesXAndZByEight()
+        Enter("10", "64", "-3")
+        Click("btnCalcNROW")
+        Assert.Equal({"80", "64", "-24"}, {Text("lblOverworldX"), Text("lblOverworldY"), Text("lblOverworldZ")})
+    End Sub
+
+    <Fact>
+    Public Sub OverworldToNetherDividesXAndZByEightFlooringDown()
+        Enter("12", "70", "-3")
+        Click("btnCalcOWNR")
+        Assert.Equal({"1", "70", "-1"}, {Text("lblOverworldX"), Text("lblOverworldY"), Text("lblOverworldZ")})
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesTheBoxesAndResults()
+        Enter("10", "64", "-3")
+        Click("btnCalcNROW")
+        Click("Button1")
+        For Each name In {"txtNetherX", "txtNetherY", "txtNetherZ", "lblOverworldX", "lblOverworldY", "lblOverworldZ"}
+            Assert.Equal("", Text(name))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub EmptyFieldThrowsAndKeepsTheOutputsSetBeforeIt()
+        Enter("5", "", "1")
+        Assert.Throws(Of InvalidCastException)(Sub() Click("btnCalcNROW"))
+        Assert.Equal("40", Text("lblOverworldX"))
+        Assert.Equal("", Text("lblOverworldY"))
+    End Sub
+End Class
