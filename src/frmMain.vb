@@ -15,8 +15,12 @@ Public Class frmMain
     End Sub
 
     Private Sub btnCalc_Click(sender As Object, e As EventArgs) Handles btnCalcNROW.Click
-        ' CInt throws on empty or non-numeric text; outputs set before the failing field keep
-        ' their new values.
+        ' CInt throws on empty or non-numeric text, so no output changes until every box holds
+        ' a number.
+        If Not (IsNumeric(txtNetherX.Text) And IsNumeric(txtNetherY.Text) And IsNumeric(txtNetherZ.Text)) Then
+            MessageBox.Show("Enter a number in each box.", Text)
+            Return
+        End If
         NetherX = CInt(txtNetherX.Text)
         lblOverworldX.Text = CStr(Math.Floor(NetherX * 8))
 
@@ -38,6 +42,10 @@ Public Class frmMain
     End Sub
 
     Private Sub btnCalcOWNR_Click(sender As Object, e As EventArgs) Handles btnCalcOWNR.Click
+        If Not (IsNumeric(txtNetherX.Text) And IsNumeric(txtNetherY.Text) And IsNumeric(txtNetherZ.Text)) Then
+            MessageBox.Show("Enter a number in each box.", Text)
+            Return
+        End If
         NetherX = CInt(txtNetherX.Text)
         ' Double division lets Math.Floor round toward negative infinity: 12 gives 1, -3 gives -1,
         ' not 0.
