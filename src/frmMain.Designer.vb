@@ -23,7 +23,7 @@ Partial Class frmMain
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
-        Me.lblOverworldXHeader = New System.Windows.Forms.Label()
+        Me.lblNetherX = New System.Windows.Forms.Label()
         Me.lblOverworld = New System.Windows.Forms.Label()
         Me.lblOverworldYHeader = New System.Windows.Forms.Label()
         Me.lblOverworldZHeader = New System.Windows.Forms.Label()
@@ -33,7 +33,7 @@ Partial Class frmMain
         Me.lblNetherZ = New System.Windows.Forms.Label()
         Me.lblNetherY = New System.Windows.Forms.Label()
         Me.lblNether = New System.Windows.Forms.Label()
-        Me.lblNetherX = New System.Windows.Forms.Label()
+        Me.lblOverworldXHeader = New System.Windows.Forms.Label()
         Me.lblOverworldX = New System.Windows.Forms.Label()
         Me.lblOverworldY = New System.Windows.Forms.Label()
         Me.lblOverworldZ = New System.Windows.Forms.Label()
@@ -42,15 +42,15 @@ Partial Class frmMain
         Me.btnCalcOWNR = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'lblOverworldXHeader
+        'lblNetherX
         '
-        Me.lblOverworldXHeader.AutoSize = True
-        Me.lblOverworldXHeader.Font = New System.Drawing.Font("Segoe UI", 24.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOverworldXHeader.Location = New System.Drawing.Point(116, 83)
-        Me.lblOverworldXHeader.Name = "lblOverworldXHeader"
-        Me.lblOverworldXHeader.Size = New System.Drawing.Size(41, 45)
-        Me.lblOverworldXHeader.TabIndex = 0
-        Me.lblOverworldXHeader.Text = "X"
+        Me.lblNetherX.AutoSize = True
+        Me.lblNetherX.Font = New System.Drawing.Font("Segoe UI", 24.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblNetherX.Location = New System.Drawing.Point(116, 83)
+        Me.lblNetherX.Name = "lblNetherX"
+        Me.lblNetherX.Size = New System.Drawing.Size(41, 45)
+        Me.lblNetherX.TabIndex = 0
+        Me.lblNetherX.Text = "X"
         '
         'lblOverworld
         '
@@ -136,15 +136,15 @@ Partial Class frmMain
         Me.lblNether.TabIndex = 8
         Me.lblNether.Text = "Current Dimension"
         '
-        'lblNetherX
+        'lblOverworldXHeader
         '
-        Me.lblNetherX.AutoSize = True
-        Me.lblNetherX.Font = New System.Drawing.Font("Segoe UI", 24.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblNetherX.Location = New System.Drawing.Point(116, 258)
-        Me.lblNetherX.Name = "lblNetherX"
-        Me.lblNetherX.Size = New System.Drawing.Size(41, 45)
-        Me.lblNetherX.TabIndex = 7
-        Me.lblNetherX.Text = "X"
+        Me.lblOverworldXHeader.AutoSize = True
+        Me.lblOverworldXHeader.Font = New System.Drawing.Font("Segoe UI", 24.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblOverworldXHeader.Location = New System.Drawing.Point(116, 258)
+        Me.lblOverworldXHeader.Name = "lblOverworldXHeader"
+        Me.lblOverworldXHeader.Size = New System.Drawing.Size(41, 45)
+        Me.lblOverworldXHeader.TabIndex = 7
+        Me.lblOverworldXHeader.Text = "X"
         '
         'lblOverworldX
         '
@@ -220,11 +220,11 @@ Partial Class frmMain
         Me.Controls.Add(Me.lblNetherZ)
         Me.Controls.Add(Me.lblNetherY)
         Me.Controls.Add(Me.lblNether)
-        Me.Controls.Add(Me.lblNetherX)
+        Me.Controls.Add(Me.lblOverworldXHeader)
         Me.Controls.Add(Me.lblOverworldZHeader)
         Me.Controls.Add(Me.lblOverworldYHeader)
         Me.Controls.Add(Me.lblOverworld)
-        Me.Controls.Add(Me.lblOverworldXHeader)
+        Me.Controls.Add(Me.lblNetherX)
         Me.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmMain"
@@ -235,7 +235,7 @@ Partial Class frmMain
 
     End Sub
 
-    Friend WithEvents lblOverworldXHeader As Label
+    Friend WithEvents lblNetherX As Label
     Friend WithEvents lblOverworld As Label
     Friend WithEvents lblOverworldYHeader As Label
     Friend WithEvents lblOverworldZHeader As Label
@@ -245,7 +245,7 @@ Partial Class frmMain
     Friend WithEvents lblNetherZ As Label
     Friend WithEvents lblNetherY As Label
     Friend WithEvents lblNether As Label
-    Friend WithEvents lblNetherX As Label
+    Friend WithEvents lblOverworldXHeader As Label
     Friend WithEvents lblOverworldX As Label
     Friend WithEvents lblOverworldY As Label
     Friend WithEvents lblOverworldZ As Label

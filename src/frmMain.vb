@@ -1,7 +1,7 @@
 Public Class frmMain
     Dim NetherX, NetherY, NetherZ As Integer
 
-    Private Sub lblOverworldXHeader_Click(sender As Object, e As EventArgs) Handles lblOverworldXHeader.Click
+    Private Sub lblNetherX_Click(sender As Object, e As EventArgs) Handles lblNetherX.Click
 
     End Sub
 
