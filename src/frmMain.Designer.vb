@@ -38,7 +38,7 @@ Partial Class frmMain
         Me.lblOverworldY = New System.Windows.Forms.Label()
         Me.lblOverworldZ = New System.Windows.Forms.Label()
         Me.btnCalcNROW = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnClear = New System.Windows.Forms.Button()
         Me.btnCalcOWNR = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
@@ -185,14 +185,14 @@ Partial Class frmMain
         Me.btnCalcNROW.Text = "Nether to Overworld"
         Me.btnCalcNROW.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnClear
         '
-        Me.Button1.Location = New System.Drawing.Point(72, 181)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 18
-        Me.Button1.Text = "Clear"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnClear.Location = New System.Drawing.Point(72, 181)
+        Me.btnClear.Name = "btnClear"
+        Me.btnClear.Size = New System.Drawing.Size(75, 23)
+        Me.btnClear.TabIndex = 18
+        Me.btnClear.Text = "Clear"
+        Me.btnClear.UseVisualStyleBackColor = True
         '
         'btnCalcOWNR
         '
@@ -209,7 +209,7 @@ Partial Class frmMain
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(486, 370)
         Me.Controls.Add(Me.btnCalcOWNR)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnClear)
         Me.Controls.Add(Me.btnCalcNROW)
         Me.Controls.Add(Me.lblOverworldZ)
         Me.Controls.Add(Me.lblOverworldY)
@@ -250,6 +250,6 @@ Partial Class frmMain
     Friend WithEvents lblOverworldY As Label
     Friend WithEvents lblOverworldZ As Label
     Friend WithEvents btnCalcNROW As Button
-    Friend WithEvents Button1 As Button
+    Friend WithEvents btnClear As Button
     Friend WithEvents btnCalcOWNR As Button
 End Class

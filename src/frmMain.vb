@@ -31,7 +31,7 @@ Public Class frmMain
         lblOverworldZ.Text = CStr(Math.Floor(NetherZ * 8))
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btnClear_Click(sender As Object, e As EventArgs) Handles btnClear.Click
         txtNetherX.Text = String.Empty
         txtNetherY.Text = String.Empty
         txtNetherZ.Text = String.Empty

@@ -51,7 +51,7 @@ Public Class frmMainTests
     Public Sub ClearEmptiesTheBoxesAndResults()
         Enter("10", "64", "-3")
         Click("btnCalcNROW")
-        Click("Button1")
+        Click("btnClear")
         For Each name In {"txtNetherX", "txtNetherY", "txtNetherZ", "lblOverworldX", "lblOverworldY", "lblOverworldZ"}
             Assert.Equal("", Text(name))
         Next
