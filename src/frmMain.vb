@@ -14,7 +14,7 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub btnCalc_Click(sender As Object, e As EventArgs) Handles btnCalcNROW.Click
+    Private Sub btnCalcNROW_Click(sender As Object, e As EventArgs) Handles btnCalcNROW.Click
         ' CInt throws on empty or non-numeric text, so no output changes until every box holds
         ' a number.
         If Not (IsNumeric(txtNetherX.Text) And IsNumeric(txtNetherY.Text) And IsNumeric(txtNetherZ.Text)) Then
